@@ -19,8 +19,7 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(_resMgr, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("DeviceApplication2.Resources", GetType(Resources).Assembly)
-                    _resMgr = temp
+                    _resMgr = New Global.System.Resources.ResourceManager("DeviceApplication2.Resources", GetType(Resources).Assembly)
                 End If
                 Return _resMgr
             End Get
